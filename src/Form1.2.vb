@@ -4,7 +4,7 @@ Imports System.Media
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled and the window is only minimized, so the program keeps running
         ' until it is ended some other way.
         e.Cancel = True
@@ -12,7 +12,11 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The notes folder and its Settings folder must exist before a note or the theme is
+        ' saved, and the saved theme is read before it is applied below.
+        IO.Directory.CreateDirectory(ZapiskiPath & "Settings")
+        setsettings()
         Mes.Items.Add("Януари")
         Mes.Items.Add("Февруари")
         Mes.Items.Add("Март")
@@ -81,9 +85,12 @@ Partial Public Class Form1
         clock.Top = 6
         TabPage5.Controls.Add(clock)
         TabClock = False
+        ' Godin's arrows raise no Click under Mono, so from here on a new year in Godin is also
+        ' taken when its value changes. Set earlier, the loading above would redraw the grid.
+        AddHandler Godin.ValueChanged, AddressOf Godin_Click
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Hide()
     End Sub
 
@@ -233,7 +240,7 @@ Partial Public Class Form1
         Form3.NotifyIcon1.Text = Me.Text
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         MsgBox("Календар v5.2" & vbCrLf & vbCrLf & "Иван Петров" & vbCrLf & "E-mail: author@calendar-author.example" & vbCrLf & "www.calendar-author.example", MsgBoxStyle.Information, "Календар")
         ' Applies only to the lines below, so a failure to open the page is ignored after the
         ' message box has closed.
@@ -243,15 +250,15 @@ Partial Public Class Form1
         Process.Start(pagetoopen)
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         RGBclock()
     End Sub
 
-    Private Sub EraseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EraseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EraseButton.Click
         TextBox1.Text = ""
     End Sub
 
-    Private Sub AppButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AppButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppButton.Click
         ' All four of month, day, hour and minute are required. Empty text in any of them stops
         ' the save.
         If SetMonth.Text <> "" And SetDay.Text <> "" And SetHour.Text <> "" And SetMin.Text <> "" Then
@@ -277,7 +284,7 @@ Partial Public Class Form1
         TextBox2.Text = ""
     End Sub
 
-    Private Sub PraznicibgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PraznicibgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PraznicibgToolStripMenuItem.Click
         MsgBox("Национални празници на Република България" & vbCrLf & _
                vbCrLf & _
                "3 Март - Освобождението на България" & vbCrLf & _
@@ -295,35 +302,35 @@ Partial Public Class Form1
         oncetime = True
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         getzapiski()
     End Sub
 
-    Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.DoubleClick
         ' Delete is enabled only while a non-empty entry is selected, and the file label is
         ' cleared otherwise.
         If ListBox1.Text <> "" Then
             PreviewZapiski2()
             ' The label reads Form3.saveslist.Text after PreviewZapiski2 has run, and shows it as
-            ' a path under C:\Kalendar_zapiski.
-            Labelfile.Text = "Файл: C:\Kalendar_zapiski\" & Form3.saveslist.Text
+            ' a path under the notes folder, ZapiskiPath.
+            Labelfile.Text = "Файл: " & ZapiskiPath & Form3.saveslist.Text
             Button7.Enabled = True
         Else : Button7.Enabled = False
             Labelfile.Text = ""
         End If
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         If ListBox1.Text <> "" Then
             PreviewZapiski2()
-            Labelfile.Text = "Файл: C:\Kalendar_zapiski\" & Form3.saveslist.Text
+            Labelfile.Text = "Файл: " & ZapiskiPath & Form3.saveslist.Text
             Button7.Enabled = True
         Else : Button7.Enabled = False
             Labelfile.Text = ""
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
         ' This re-checks the selection because the button state may not match the current
         ' selection.

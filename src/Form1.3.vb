@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' offsets are fixed integers, so half-hour or quarter-hour zones cannot be expressed here, and
     ''' nothing in this handler changes an offset with the date.
     ''' </summary>
-    Private Sub CityList1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CityList1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CityList1.SelectedIndexChanged
         ' This is set before the Select and on every path, so any selection switches the mode,
         ' even one that matches no case. Because the assignment comes ahead of each zoneshow()
         ' call, the flag is already True whenever that call runs.

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' every later city onto another city's offset. Offsets run from -12 to 12. Many positions
     ''' share one value, so repeated offsets are expected.
     ''' </summary>
-    Private Sub CityList2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CityList2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CityList2.SelectedIndexChanged
         ' This is set before the Select, so it becomes True even when no Case matches. That
         ' happens for index -1 with nothing selected, or any index past 254. In that case utc2
         ' keeps its earlier value and the clock is not redrawn.
@@ -242,7 +242,7 @@ Partial Public Class Form1
             Case 112
                 utc2 = -8 : zoneshow2()
             Case 113
-                utc2 = 1 : zoneshow()
+                utc2 = 1 : zoneshow2()
             Case 114
                 utc2 = 10 : zoneshow2()
             Case 115

@@ -42,6 +42,32 @@ Partial Public Class Form1
             e.Graphics.DrawImage(DrawClock, 0, 0, Width, Height)
         End Sub
 
+        Private face As New Bitmap(290, 290)
+
+        ''' <summary>
+        ''' Draws the clock face for the current time on the one 290x290 image the panel keeps, and
+        ''' returns it: hour marks, a black hour hand (70), a blue minute hand (100) and a red second
+        ''' hand (115), measured from the centre.
+        ''' </summary>
+        Private Function DrawClock() As Image
+            Dim centre As New Point(145, 145)
+            Dim t As Date = Now
+            Using g As Graphics = Graphics.FromImage(face), minutePen As New Pen(Color.Blue, 5), secondPen As New Pen(Color.Red, 3)
+                g.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
+                g.Clear(Color.White)
+                g.DrawEllipse(Pens.Black, 5, 5, 280, 280)
+                For h As Integer = 0 To 11
+                    Dim mark As Point = FindPointOnCircle(centre, 128, h * 30)
+                    g.FillEllipse(Brushes.Black, mark.X - 4, mark.Y - 4, 8, 8)
+                Next h
+                ' Angle 0 points right, so 12 o'clock is -90 degrees.
+                DrawHand(centre, FindPointOnCircle(centre, 70, (t.Hour Mod 12 + t.Minute / 60) * 30 - 90), g)
+                DrawHand(centre, FindPointOnCircle(centre, 100, (t.Minute + t.Second / 60) * 6 - 90), g, minutePen)
+                DrawHand(centre, FindPointOnCircle(centre, 115, t.Second * 6 - 90), g, secondPen)
+            End Using
+            Return face
+        End Function
+
         Private Function ChangeImageColor(source As Image, nCol As Color) As Bitmap
 
         End Function
@@ -229,7 +255,7 @@ Partial Public Class Form1
     End Sub
 
     ' Отвори Записки 
-    Private Sub MnuShowThisSaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MnuShowThisSaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuShowThisSaveToolStripMenuItem.Click
         PreviewZapiski3()
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
@@ -251,11 +277,11 @@ Partial Public Class Form1
             SelectDay = SetDay.SelectedIndex + 1
         End If
     End Sub
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         getzapiski()
     End Sub
 
-    Private Sub MnuStandartTopicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MnuStandartTopicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuStandartTopicToolStripMenuItem.Click
 
         SetTopic1()
         ' Settings are saved after the theme is applied, so the stored choice matches what is
@@ -263,20 +289,20 @@ Partial Public Class Form1
         savesettings()
     End Sub
 
-    Private Sub MnuTopic1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MnuTopic1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuTopic1ToolStripMenuItem.Click
 
         SetTopic2()
         savesettings()
     End Sub
 
-    Private Sub MnuTopic2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MnuTopic2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuTopic2ToolStripMenuItem.Click
 
         SetTopic3()
         savesettings()
 
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim x As Integer
         Dim y As Integer
         Dim p As Point
@@ -289,7 +315,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ClockToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClockToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockToolStripMenuItem.Click
         ' Every clock entry restarts the colour at pure red and enables Timer1 before RGBclock
         ' runs and Form4 is shown.
         R = 255
@@ -567,15 +593,15 @@ Partial Public Class Form1
         TabClock = False
     End Sub
 
-    Private Sub TabPage2_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage2_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage2.Enter
         TabClock = False
     End Sub
 
-    Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage3_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage3.Enter
         TabClock = False
     End Sub
 
-    Private Sub TabPage4_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabPage4_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabPage4.Enter
         TabClock = False
     End Sub
 

@@ -17,13 +17,19 @@ Module Module3
     Public B As String
     Public Message0 As String
     Public Message1 As String
+    ''' <summary>
+    ''' The notes folder, ending in its separator: C:\Kalendar_zapiski\ on Windows and Kalendar_zapiski
+    ''' in the user's home elsewhere. The settings file kset.dat sits in its Settings folder.
+    ''' </summary>
+    Public ZapiskiPath As String = If(IO.Path.DirectorySeparatorChar = "\"c, "C:\Kalendar_zapiski\",
+        IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Kalendar_zapiski") & "/")
 
 
     Function setsettings() As Integer
         On Error Resume Next
-        If System.IO.File.Exists("C:\Kalendar_zapiski\Settings\kset.dat") = True Then
+        If System.IO.File.Exists(ZapiskiPath & "Settings/kset.dat") = True Then
 
-            Dim readertxtsettings As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\Settings\kset.dat")
+            Dim readertxtsettings As IO.StreamReader = New IO.StreamReader(ZapiskiPath & "Settings/kset.dat")
             Form3.txtOpenFiles.Text = readertxtsettings.ReadToEnd
             readertxtsettings.Close()
             Form3.txtOpenFiles.Select(0, 0)
@@ -37,7 +43,7 @@ Module Module3
         ' The order written here, flag then theme, must match the lines setsettings reads.
         StartTF = startkalendar & vbCrLf
         StartTF = StartTF & Theme
-        Dim writertxtsettings As IO.StreamWriter = New IO.StreamWriter("C:\Kalendar_zapiski\Settings\kset.dat")
+        Dim writertxtsettings As IO.StreamWriter = New IO.StreamWriter(ZapiskiPath & "Settings/kset.dat")
         writertxtsettings.WriteLine(StartTF)
         writertxtsettings.Close()
     End Function
@@ -56,8 +62,8 @@ Module Module3
         For i = 0 To Form3.saveslist.Items.Count - 1
             Form3.saveslist.SelectedIndex = i
             On Error Resume Next
-            If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-                Dim translator1 As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+            If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+                Dim translator1 As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
                 Form3.txtOpenFiles.Text = translator1.ReadToEnd
                 translator1.Close()
                 Form3.txtOpenFiles.Select(0, 0)
@@ -75,7 +81,7 @@ Module Module3
             SaveNote = SetTimeSh & vbCrLf
             SaveNote = SaveNote & setzapisi & vbCrLf
             SaveNote = SaveNote & Form1.TextBox1.Text
-            Dim txtw As System.IO.StreamWriter = New System.IO.StreamWriter("C:\Kalendar_zapiski\" & symbolchr & ".dat")
+            Dim txtw As System.IO.StreamWriter = New System.IO.StreamWriter(ZapiskiPath & symbolchr & ".dat")
             txtw.WriteLine(SaveNote)
             txtw.Close()
             getzapiski()
@@ -85,8 +91,8 @@ Module Module3
     End Function
     Function openzapiski() As Integer
         On Error Resume Next
-        If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-            Dim readertxt As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+        If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+            Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
             Form3.txtOpenFiles.Text = readertxt.ReadToEnd
             readertxt.Close()
             Form3.txtOpenFiles.Select(0, 0)
@@ -96,13 +102,13 @@ Module Module3
     Function getzapiski() As Integer
         On Error Resume Next
         Form3.saveslist.Items.Clear()
-        Dim Folderpath = New System.IO.DirectoryInfo("C:\Kalendar_zapiski\")
+        Dim Folderpath = New System.IO.DirectoryInfo(ZapiskiPath)
         Dim files As IO.FileInfo()
 
         files = Folderpath.GetFiles("*.dat")
         For Each aFile In files
             ' Each entry's text is used as the file name under the notes folder.
-            Form3.saveslist.Items.Add(aFile)
+            Form3.saveslist.Items.Add(aFile.Name)
         Next
         ' ShowAll fills ListBox1 in the same order, so an index in ListBox1 selects the same note
         ' in saveslist; PreviewZapiski2 and DeleteSaves rely on this.
@@ -126,8 +132,8 @@ Module Module3
     End Function
     Function PreviewZapiski() As Integer
         getvreme()
-        If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-            Dim readertxt As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+        If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+            Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
             Form3.txtOpenFiles.Text = readertxt.ReadToEnd
             readertxt.Close()
             Form3.txtOpenFiles.Select(0, 0)
@@ -152,8 +158,8 @@ Module Module3
     Function PreviewZapiski2() As Integer
         ' The lists are parallel, so the same index picks the file for the selected row.
         Form3.saveslist.SelectedIndex = Form1.ListBox1.SelectedIndex
-        If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-            Dim readertxt As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+        If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+            Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
             Form3.txtOpenFiles.Text = readertxt.ReadToEnd
             readertxt.Close()
             Form3.txtOpenFiles.Select(0, 0)
@@ -167,8 +173,8 @@ Module Module3
     Function PreviewZapiski3() As Integer
         For i = 0 To Form3.saveslist.Items.Count - 1
             Form3.saveslist.SelectedIndex = i
-            If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-                Dim readertxt As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+            If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+                Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
                 Form3.txtOpenFiles.Text = readertxt.ReadToEnd
                 readertxt.Close()
                 Form3.txtOpenFiles.Select(0, 0)
@@ -201,8 +207,8 @@ Module Module3
             Form3.Timer1.Enabled = False
             ' Reselect by ListBox1's index, which is the one the user confirmed.
             Form3.saveslist.SelectedIndex = Form1.ListBox1.SelectedIndex
-            If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-                My.Computer.FileSystem.DeleteFile("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+            If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+                My.Computer.FileSystem.DeleteFile(ZapiskiPath & Form3.saveslist.Text)
                 Form1.TextBox4.Text = ""
                 Form1.txtShowIn.Text = ""
                 Form1.txtDateCreate.Text = ""
@@ -225,8 +231,8 @@ Module Module3
             Form3.txtOpenFiles.Text = ""
             For i = 0 To Form3.saveslist.Items.Count
                 Form3.saveslist.SelectedIndex = i
-                If System.IO.File.Exists("C:\Kalendar_zapiski\" & Form3.saveslist.Text) = True Then
-                    Dim readertxt As IO.StreamReader = New IO.StreamReader("C:\Kalendar_zapiski\" & Form3.saveslist.Text)
+                If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
+                    Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
                     Form3.txtOpenFiles.Text = readertxt.ReadToEnd
                     readertxt.Close()
                     Form3.txtOpenFiles.Select(0, 0)
@@ -335,7 +341,7 @@ Module Module3
             If simvol >= 97 And simvol <= 122 Then
                 symbolchr = symbolchr & Chr(simvol)
             End If
-            If System.IO.File.Exists("C:\Kalendar_zapiski\" & symbolchr & ".dat") = True Then
+            If System.IO.File.Exists(ZapiskiPath & symbolchr & ".dat") = True Then
                 ' The recursive call starts a fresh name and returns with 14 characters, so the
                 ' length test below also ends this loop.
                 GenerateName()
