@@ -85,9 +85,14 @@ Partial Public Class Form1
         clock.Top = 6
         TabPage5.Controls.Add(clock)
         TabClock = False
-        ' Godin's arrows raise no Click under Mono, so from here on a new year in Godin is also
-        ' taken when its value changes. Set earlier, the loading above would redraw the grid.
-        AddHandler Godin.ValueChanged, AddressOf Godin_Click
+        ' Under Mono a click on Godin's arrows or box raises Click on that part only, not on
+        ' Godin, so each part's Click is handed on to Godin_Click too.
+        For Each part As Control In Godin.Controls
+            AddHandler part.Click, AddressOf Godin_Click
+        Next
+        ' Mono raises Load again each time the window is made anew, as after a change of
+        ' ShowInTaskbar, and a second run would fill the lists twice: it runs once.
+        RemoveHandler Me.Load, AddressOf Form1_Load
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -139,7 +144,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' This handler is also bound to SelectedIndexChanged, so every month change runs the
-    ''' recalculation twice. Only the first handler calls ShowInKalend.
+    ''' recalculation twice. It runs second, and its PokazvaneData clears the marks that the
+    ''' first handler's ShowInKalend set, so it calls ShowInKalend as well.
     ''' </summary>
     Private Sub Mes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mes.SelectedIndexChanged
 
@@ -178,6 +184,7 @@ Partial Public Class Form1
         SkrivaneNula()
         DenOtGodinkata()
         PokazvaneData()
+        ShowInKalend()
     End Sub
 
     Private Sub Godin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Godin.Click
