@@ -142,6 +142,8 @@ Public Class NotesTests
     Sub ThemeIsSavedAndAppliedAtTheNextStart()
         Ui.Run(Sub() Ui.Calendar().MnuTopic2ToolStripMenuItemToolStripMenuItem.PerformClick())
         Assert.Equal({"False", "3"}, File.ReadAllLines(ZapiskiPath & "Settings/kset.dat"))
+        ' A new start begins with nothing in memory.
+        Ui.Run(Sub() Theme = Nothing)
         Ui.Restart()
         Ui.Run(Sub()
                    Dim f = Ui.Calendar()
