@@ -435,9 +435,10 @@ Partial Public Class Form1
 
     Private Sub HideToolStripMenuItem1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideToolStripMenuItem1ToolStripMenuItem.Click
         ' The form is hidden, not closed, so its fields and timers live on. With the taskbar entry
-        ' gone it can only come back through code.
-        Me.Hide()
+        ' gone it can only come back through code. The entry goes first: changing it makes the
+        ' window anew, which would show a hidden form again.
         Me.ShowInTaskbar = False
+        Me.Hide()
 
     End Sub
 

@@ -153,6 +153,7 @@ Public Class CalendarTests
                    f.Show()
                    f.HideToolStripMenuItem1ToolStripMenuItem.PerformClick()
                    Assert.False(f.Visible)
+                   Assert.False(Ui.OnScreen(f))
                    Assert.False(f.ShowInTaskbar)
                    f.ShowInTaskbar = True
                    f.Show()

@@ -37,6 +37,7 @@ Public Class HelperFormTests
                    f.HideToolStripMenuItem1ToolStripMenuItem.PerformClick()
                    Ui.Raise(Ui.Forms.Form3.NotifyIcon1, "OnDoubleClick", EventArgs.Empty)
                    Assert.True(f.Visible)
+                   Assert.True(Ui.OnScreen(f))
                    Assert.True(f.ShowInTaskbar)
                    Assert.Equal(FormWindowState.Normal, f.WindowState)
                    Assert.Equal(12, f.Mes.Items.Count)

@@ -41,6 +41,16 @@ Module Ui
         Return f
     End Function
 
+    ''' <summary>
+    ''' Whether the form's window is on the screen, once the forms' thread has run its pending
+    ''' messages: Mono's own record of the window says so, where Visible may not.
+    ''' </summary>
+    Function OnScreen(f As Form) As Boolean
+        Application.DoEvents()
+        Dim window = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd").GetMethod("ObjectFromHandle").Invoke(Nothing, {f.Handle})
+        Return CBool(window.GetType().GetField("mapped", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(window))
+    End Function
+
     ''' <summary>Runs the action on the forms' thread and hands back what it failed with.</summary>
     Sub Run(action As Action)
         SyncLock GetType(Ui)
