@@ -586,11 +586,11 @@ Partial Public Class Form1
             ' as Integers. Anything that reads SetDay.Items back gets both kinds of value.
             If Loc1 < 10 Then : SetDay.Items.Add("0" & Loc1) : End If : If Loc1 >= 10 Then : SetDay.Items.Add(Loc1) : End If
 
-            ' This runs only once the list passes 31 entries. That can happen only when SDay is
-            ' the last day of a 31-day month: the step past "Днес" then adds an Integer 32. Remove
-            ' matches that item by value, and it works only because numbers of 10 and up are
-            ' stored as Integers, not strings.
-            If SetDay.Items.Count > 31 Then : SetDay.Items.Remove(32) : End If
+            ' This runs only once the list passes MaxDays entries. That happens when SDay is the
+            ' last day of the chosen month: the step past "Днес" then adds an Integer MaxDays + 1.
+            ' Remove matches that item by value, and it works only because numbers of 10 and up
+            ' are stored as Integers, not strings.
+            If SetDay.Items.Count > MaxDays Then : SetDay.Items.Remove(CInt(MaxDays) + 1) : End If
 
         Next Loc1
         ' The first nine entries get a leading "0" so that SelectMounth has two characters. With

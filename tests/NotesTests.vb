@@ -32,6 +32,26 @@ Public Class NotesTests
         Return Directory.GetFiles(ZapiskiPath, "*.dat")
     End Function
 
+    ''' <summary>On the last day of November and of February "Днес" takes that day's place and the list ends there.</summary>
+    <Fact>
+    Sub DayListEndsAtTheMonthsLastDay()
+        Ui.Run(Sub()
+                   Dim f = Ui.Calendar()
+                   Try
+                       For Each shown In {11, 2}
+                           f.SetMonth.SelectedIndex = -1
+                           SDay = Date.DaysInMonth(If(Visokosna, 2024, 2026), shown)
+                           f.SetMonth.SelectedIndex = shown - 1
+                           Assert.Equal(SDay, f.SetDay.Items.Count)
+                           Assert.Equal("Днес", CStr(f.SetDay.Items(SDay - 1)))
+                       Next
+                   Finally
+                       SDay = Date.Today.Day
+                       f.SetMonth.SelectedIndex = -1
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Sub SaveNote()
         Dim said = SaveNote(9, 5, 7, 3, "Среща" & vbCrLf & "в залата")
