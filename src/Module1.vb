@@ -258,9 +258,9 @@ Module Module1
         Call DenOtSedmicata()
         Call SkrivaneNula()
         Call DenOtGodinkata()
-        ' Runs again after Korekcia or Korekcia2, so a day 31 added there can be highlighted and a
-        ' cleared February 29 or 30 loses its colour. WeekCount has already run inside
-        ' DenOtGodinkata, using the WeekLine from the first pass in Navigacia.
+        ' Runs again after Korekcia2, so a cleared February 29 or 30 loses its colour. WeekCount
+        ' has already run inside DenOtGodinkata, using the WeekLine that Korekcia or the first
+        ' pass in Navigacia left.
         Call PokazvaneData()
         Call ShowInKalend()
         ' NotifyIcon.Text accepts at most 63 characters. The title built in DenOtSedmicata is
@@ -633,7 +633,8 @@ Module Module1
     End Function
     ''' <summary>
     ''' Kalend stops at 30, so this writes day 31 into the cell 30 places after the cell that holds
-    ''' 1. Example: with the 1st in L3, day 31 goes in L33.
+    ''' 1. Example: with the 1st in L3, day 31 goes in L33. It then highlights again, so that on the
+    ''' 31st WeekLine points at day 31 before WeekCount reads it.
     ''' </summary>
     Public Function Korekcia() As Integer
         ' This compares month codes, not month numbers. Because codes are shared, the test passes
@@ -682,6 +683,7 @@ Module Module1
             End If
 
         End If
+        Call PokazvaneData()
     End Function
     ''' <summary>
     ''' For February. Kalend has already numbered up to 30, so every cell after day 28 is set back
@@ -1210,13 +1212,16 @@ Module Module1
     End Function
 
     ''' <summary>
-    ''' Redraws the grid for the year in Godin and the month in Mes. DvaDniG here is Godin minus
-    ''' 2000 for every year. Navigacia again runs before SMounth is taken from Mes. The title,
-    ''' hidden cells and week labels are not touched here.
+    ''' Redraws the grid for the year in Godin and the month in Mes. Navigacia again runs before
+    ''' SMounth is taken from Mes. The title, hidden cells and week labels are not touched here.
     ''' </summary>
     Public Function ToDay() As Integer
         SYear = Form1.Godin.Value
-        DvaDniG = Form1.Godin.Value - 2000
+        If SYear >= 2000 Then
+            DvaDniG = Form1.Godin.Value - 2000
+        Else
+            DvaDniG = Form1.Godin.Value - 1900
+        End If
         Nulirane()
         Navigacia()
 
@@ -1636,12 +1641,20 @@ Module Module1
         ' is day 75 and a Friday (5), so 75 - 5 + 10 = 80 and 80 / 7 = 11.43, which gives week 11.
         Week = ((Den_Godinka - DayOfWeek + 10) / 7) - ((Den_Godinka - DayOfWeek + 10) \ 7)
         Week = ((Den_Godinka - DayOfWeek + 10) / 7) - Week
-        ' A result of 0 means the date falls in the last week of the previous year, and it is
-        ' shown as 52. A result of 53 is shown as 1.
-        If (Week) < 1 Then
-            Week = 52
+        ' LastWeek is the number of weeks of the year whose turn the month shows: the year before
+        ' for January, this year for December. It is 53 when that year's December 31 is a Thursday,
+        ' or a Friday in a leap year. So the 1st shown (Sbor, 0 = Sunday) is then a Friday, or a
+        ' Saturday after a leap year, in January, and a Tuesday, or a leap Wednesday, in December.
+        Dim LastWeek As Integer = 52
+        If SMounth = 1 And (CDbl(Sbor) = 5 Or CDbl(Sbor) = 6 And (SYear - 1) Mod 4 = 0) Or SMounth = 12 And (CDbl(Sbor) = 2 Or CDbl(Sbor) = 3 And Visokosna) Then
+            LastWeek = 53
         End If
-        If (Week) > 52 Then
+        ' A result of 0 means the date falls in the last week of the previous year. A result past
+        ' LastWeek is week 1 of the next year.
+        If (Week) < 1 Then
+            Week = LastWeek
+        End If
+        If (Week) > LastWeek Then
             Week = 1
         End If
 
@@ -1729,18 +1742,20 @@ Module Module1
 
 
         ' These fix-ups compare label text and run in order, so each test sees the labels already
-        ' rewritten by the blocks above it. A first row set to "52" here also triggers the later
-        ' week01 = "52" block. The labels hold the text of a whole-number Double, for example
-        ' "52", so plain string equality matches.
-        If Form1.week01.Text = "1" Then
-            Form1.week01.Text = "52"
+        ' rewritten by the blocks above it. A first row of 0 is the last week of the previous year,
+        ' and set to LastWeek here it also triggers the later week01 = LastWeek block. A fifth row
+        ' one past LastWeek is week 1. A December has a sixth row only in a year of 52 weeks, and
+        ' there a sixth row of 53 or 1 is week 1. The labels hold the text of a whole-number
+        ' Double, for example "52", so plain string equality matches.
+        If Form1.week01.Text = "0" Then
+            Form1.week01.Text = LastWeek
             Form1.week02.Text = "1"
             Form1.week03.Text = "2"
             Form1.week04.Text = "3"
             Form1.week05.Text = "4"
             Form1.week06.Text = "5"
         End If
-        If Form1.week05.Text = "52" Then
+        If Form1.week05.Text = CStr(LastWeek + 1) Then
             Form1.week05.Text = "1"
             Form1.week06.Text = "2"
             Form1.week04.Text = "52"
@@ -1751,7 +1766,7 @@ Module Module1
         End If
 
 
-        If Form1.week06.Text = "52" Then
+        If Form1.week06.Text = "53" Or Form1.week06.Text = "1" Then
             Form1.week06.Text = "1"
             Form1.week05.Text = "52"
             Form1.week04.Text = "51"
@@ -1781,7 +1796,7 @@ Module Module1
             Form1.week06.Text = "6"
         End If
 
-        If Form1.week01.Text = "52" Then
+        If Form1.week01.Text = CStr(LastWeek) Then
             Form1.week02.Text = "1"
             Form1.week03.Text = "2"
             Form1.week04.Text = "3"

@@ -75,6 +75,26 @@ Public Class CalendarTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The week rows at the turn of the year, with the 15th highlighted: January 2024 begins with
+    ''' week 1 and December 2027 ends with week 52.
+    ''' </summary>
+    <Fact>
+    Sub WeekRowsAtTheTurnOfTheYear()
+        Ui.Run(Sub()
+                   Dim f = Ui.Calendar()
+                   Try
+                       Module1.Day = "1" : Module1.Day2 = "5"
+                       For Each shown In {(2024, 1, "1,2,3,4,5"), (2027, 12, "48,49,50,51,52")}
+                           Ui.ShowMonth(shown.Item1, shown.Item2)
+                           Assert.Equal(shown.Item3, String.Join(",", {f.week01, f.week02, f.week03, f.week04, f.week05}.Select(Function(l) l.Text)))
+                       Next
+                   Finally
+                       Module1.Day = DateString(3) : Module1.Day2 = DateString(4)
+                   End Try
+               End Sub)
+    End Sub
+
     <Fact>
     Sub AnotherMonth()
         Ui.Run(Sub()
