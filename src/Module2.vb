@@ -6,10 +6,10 @@ Module Module2
     Public Function TotalTimeInSec() As Integer
         TotalSec = "0"
         InitialSec = "0"
-        ' The fields must hold numbers, since their text is converted implicitly to Double.
-        Seconds = Form2.txtSec.Text
-        Minits = Form2.txtMin.Text
-        Hours = Form2.txtHrs.Text
+        ' Val reads the number at the start of each field, and 0 from an empty field or text.
+        Seconds = Val(Form2.txtSec.Text)
+        Minits = Val(Form2.txtMin.Text)
+        Hours = Val(Form2.txtHrs.Text)
         ' For example, 1 h 2 min 3 s gives 3600 + 120 + 3 = 3723 seconds.
         TotalSec = (Hours * 3600) + (Minits * 60) + (Seconds * 1)
         InitialSec = TotalSec
@@ -23,7 +23,8 @@ Module Module2
 
     Public Function Timer() As Integer
         On Error Resume Next
-        TotalSec = TotalSec - 1
+        ' Never below 0, so that a start at 0 or with a fraction of a second still ends.
+        TotalSec = Math.Max(TotalSec - 1, 0)
         ' Integer division splits the remaining seconds back into the fields, e.g. 3723 gives 1 h,
         ' 2 min, 3 s.
         Hours = TotalSec \ 3600

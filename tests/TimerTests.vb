@@ -42,4 +42,25 @@ Public Class TimerTests
                    Ui.Forms.Form2.Close()
                End Sub)
     End Sub
+
+    ''' <summary>An empty field counts as 0, and a start at 0 ends at the first tick.</summary>
+    <Fact>
+    Sub CountdownFromNothingEnds()
+        Dim timer As Form2 = Nothing
+        Ui.Run(Sub()
+                   Ui.Calendar().TimerToolStripMenuItemToolStripMenuItem.PerformClick()
+                   timer = Ui.Forms.Form2
+                   timer.txtHrs.Text = ""
+                   timer.txtMin.Text = "0"
+                   timer.txtSec.Text = "0"
+                   timer.Button1.PerformClick()
+               End Sub)
+        Ui.WaitUntil(Function() timer.lblstatus.Text = "Таймер: нулиран!")
+        Ui.Run(Sub()
+                   Assert.Equal("0", timer.txtSec.Text)
+                   Assert.False(Ui.Forms.Form3.Timer3.Enabled)
+                   Ui.Forms.FormNotification.Close()
+                   timer.Close()
+               End Sub)
+    End Sub
 End Class
