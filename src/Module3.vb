@@ -214,14 +214,13 @@ Module Module3
                 Form1.txtDateCreate.Text = ""
                 Form1.Labelfile.Text = ""
 
-                Form3.Timer1.Enabled = True
-
                 ' After deletion the list, the date view and the highlights are rebuilt so indices
                 ' stay aligned.
                 getzapiski()
                 PokazvaneData()
                 ShowInKalend()
             End If
+            Form3.Timer1.Enabled = True
         End If
     End Function
     Function ShowInKalend() As Integer

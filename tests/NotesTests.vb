@@ -134,7 +134,12 @@ Public Class NotesTests
                    Assert.Equal({"Втора"}, f.ListBox1.Items.Cast(Of String))
                    Assert.Equal("", f.TextBox4.Text)
                    Assert.Equal("", f.Labelfile.Text)
+                   f.ListBox1.SelectedIndex = 0
                End Sub)
+        ' A note whose file is already gone: nothing to delete, and the reminders go on.
+        File.Delete(Notes().Single())
+        Ui.Answering(DialogResult.Yes, Sub() f.Button7.PerformClick())
+        Ui.Run(Sub() Assert.True(Ui.Forms.Form3.Timer1.Enabled))
     End Sub
 
     ''' <summary>March 2026 starts on a Sunday, so day 10 is cell L16.</summary>
