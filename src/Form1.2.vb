@@ -252,9 +252,7 @@ Partial Public Class Form1
         ' Applies only to the lines below, so a failure to open the page is ignored after the
         ' message box has closed.
         On Error Resume Next
-        Dim pagetoopen As String
-        pagetoopen = "http://www.calendar-author.example/"
-        Process.Start(pagetoopen)
+        Process.Start("http://www.calendar-author.example/")
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

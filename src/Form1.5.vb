@@ -14,8 +14,7 @@ Partial Public Class Form1
             ' With origin (100,100), radius 50 and angle 90 the result is (100,150), straight
             ' below; -90 gives the top. The Double coordinates are rounded to Integer on
             ' conversion.
-            Dim pointOnCircle As New Point(radius * Math.Cos(Math.PI * angleDegrees / 180) + originPoint.X, radius * Math.Sin(Math.PI * angleDegrees / 180) + originPoint.Y)
-            Return pointOnCircle
+            Return New Point(radius * Math.Cos(Math.PI * angleDegrees / 180) + originPoint.X, radius * Math.Sin(Math.PI * angleDegrees / 180) + originPoint.Y)
 
         End Function
 
@@ -303,15 +302,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim x As Integer
-        Dim y As Integer
-        Dim p As Point
         ' Screen mouse position minus the form location gives a point relative to the form, which
-        ' is what Show(Me, p) expects. The fixed offsets only nudge the menu near the cursor.
-        x = System.Windows.Forms.Control.MousePosition.X - Location.X - 5
-        y = System.Windows.Forms.Control.MousePosition.Y - Location.Y - 23
-        p = New Point(x, y)
-        ContextMenuStrip1.Show(Me, p)
+        ' is what Show(Me, point) expects. The fixed offsets only nudge the menu near the cursor.
+        ContextMenuStrip1.Show(Me, New Point(System.Windows.Forms.Control.MousePosition.X - Location.X - 5,
+                                             System.Windows.Forms.Control.MousePosition.Y - Location.Y - 23))
 
     End Sub
 
@@ -428,8 +422,7 @@ Partial Public Class Form1
         ' Only statements after this line are covered, so errors from launching the default
         ' browser are ignored. The message box above is not covered.
         On Error Resume Next
-        Dim ObjUrl As String = "http://www.calendar.example/"
-        System.Diagnostics.Process.Start(ObjUrl)
+        System.Diagnostics.Process.Start("http://www.calendar.example/")
 
     End Sub
 

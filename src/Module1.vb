@@ -1225,9 +1225,7 @@ Module Module1
         Nulirane()
         Navigacia()
 
-        Dim SelectedMounth As Integer
-        SelectedMounth = Form1.Mes.SelectedIndex
-        Select Case SelectedMounth
+        Select Case Form1.Mes.SelectedIndex
             Case 0
                 SMounth = 1
                 Call Korekcia()
