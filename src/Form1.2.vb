@@ -207,7 +207,7 @@ Partial Public Class Form1
         ' This assignment fires both month handlers while SYear still holds the year string, so
         ' SYear is reset to a number right after.
         Mes.SelectedIndex = SMounth - 1
-        SYear = Convert.ToInt32(Godin.Value)
+        SYear = Godin.Value
 
         If SYear >= 2000 Then
             DvaDniG = Godin.Value - 2000

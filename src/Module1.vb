@@ -140,7 +140,7 @@ Module Module1
         num = 0
         Do While num <= 59
             If num < 10 Then
-                Form1.SetMin.Items.Add("0" & CStr(num))
+                Form1.SetMin.Items.Add("0" & num)
             End If
             If num >= 10 Then
                 Form1.SetMin.Items.Add(num)
@@ -150,7 +150,7 @@ Module Module1
         num = 0
         Do While num <= 23
             If num < 10 Then
-                Form1.SetHour.Items.Add("0" & CStr(num))
+                Form1.SetHour.Items.Add("0" & num)
             End If
             If num >= 10 Then
                 Form1.SetHour.Items.Add(num)
@@ -181,9 +181,9 @@ Module Module1
         Year2 = DateString(7)
         Year3 = DateString(8)
         Year4 = DateString(9)
-        SDay = CInt(Day & Day2)
-        SMounth = CInt(Mounth & Mounth2)
-        SYear = CInt(Year & Year2 & Year3 & Year4)
+        SDay = Day & Day2
+        SMounth = Mounth & Mounth2
+        SYear = Year & Year2 & Year3 & Year4
         ' The parsed year and month are pushed into the form controls, and SYear is then read back
         ' from Godin. The rest of the refresh uses the same value that IzborGodina reads.
         Form1.Godin.Value = SYear
@@ -355,13 +355,13 @@ Module Module1
         ' 24 + 6 + 3 + 1 = 40, and 40 Mod 7 = 5, Friday.
         If SYear >= 2000 And SYear <= 2099 Then
             Sbor = God2000_2099_6 + DvaDniG + DvaDniG \ 4 + Mesec + 1
-            Sbor = CDbl(Sbor) Mod 7
+            Sbor = Sbor Mod 7
         End If
         ' Same sum with century offset 0 for 1900–1999. For a year outside 1900–2099 neither
         ' branch runs, and Sbor keeps the value from the previous call.
         If SYear >= 1900 And SYear <= 1999 Then
             Sbor = God1900_1999_0 + DvaDniG + DvaDniG \ 4 + Mesec + 1
-            Sbor = CDbl(Sbor) Mod 7
+            Sbor = Sbor Mod 7
         End If
 
     End Function
@@ -373,34 +373,34 @@ Module Module1
     ''' left to Korekcia and Korekcia2.
     ''' </summary>
     Public Function Kalend() As Integer
-        If CDbl(Sbor) = 1 Then
+        If Sbor = 1 Then
             Form1.L1.Text = 1
         End If
-        If CDbl(Sbor) = 2 Then
+        If Sbor = 2 Then
             Form1.L2.Text = 1
         End If
 
-        If CDbl(Sbor) = 3 Then
+        If Sbor = 3 Then
             Form1.L3.Text = 1
         End If
 
-        If CDbl(Sbor) = 4 Then
+        If Sbor = 4 Then
             Form1.L4.Text = 1
         End If
 
-        If CDbl(Sbor) = 5 Then
+        If Sbor = 5 Then
             Form1.L5.Text = 1
         End If
 
-        If CDbl(Sbor) = 6 Then
+        If Sbor = 6 Then
             Form1.L6.Text = 1
         End If
 
-        If CDbl(Sbor) = 7 Then
+        If Sbor = 7 Then
             Form1.L7.Text = 1
         End If
 
-        If CDbl(Sbor) = 0 Then
+        If Sbor = 0 Then
             Form1.L7.Text = 1
         End If
 
@@ -1160,7 +1160,7 @@ Module Module1
     ''' with Nulirane first.
     ''' </summary>
     Public Function Navigacia() As Integer
-        SDay = CInt(Day & Day2)
+        SDay = Day & Day2
         Call Iz4islqvaneDen()
         Call Kalend()
         Call PokazvaneData()
@@ -1270,12 +1270,12 @@ Module Module1
     Public Function DenOtSedmicata() As Integer
         If SYear >= 2000 And SYear <= 2099 Then
             DD = God2000_2099_6 + DvaDniG + DvaDniG \ 4 + Mesec + SDay
-            DD = CDbl(DD) Mod 7
+            DD = DD Mod 7
         End If
 
         If SYear >= 1900 And SYear <= 1999 Then
             DD = God1900_1999_0 + DvaDniG + DvaDniG \ 4 + Mesec + SDay
-            DD = CDbl(DD) Mod 7
+            DD = DD Mod 7
         End If
 
 
@@ -1327,40 +1327,40 @@ Module Module1
             PokazvaneMesec = "Декември"
         End If
 
-        If CDbl(DD) = 1 Then
-            Form1.Text = "Понеделник, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 1 Then
+            Form1.Text = "Понеделник, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 2 Then
-            Form1.Text = "Вторник, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 2 Then
+            Form1.Text = "Вторник, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 3 Then
-            Form1.Text = "Сряда, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 3 Then
+            Form1.Text = "Сряда, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 4 Then
-            Form1.Text = "Четвъртък, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 4 Then
+            Form1.Text = "Четвъртък, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 5 Then
-            Form1.Text = "Петък, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 5 Then
+            Form1.Text = "Петък, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 6 Then
-            Form1.Text = "Събота, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 6 Then
+            Form1.Text = "Събота, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
-        If CDbl(DD) = 7 Then
-            Form1.Text = "Неделя, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 7 Then
+            Form1.Text = "Неделя, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
 
         ' Mod 7 gives 0 for Sunday. The check for 7 above can never match.
-        If CDbl(DD) = 0 Then
-            Form1.Text = "Неделя, " & CStr(SDay) & " " & PokazvaneMesec & ", " & CStr(SYear)
+        If DD = 0 Then
+            Form1.Text = "Неделя, " & SDay & " " & PokazvaneMesec & ", " & SYear
         End If
         ' The status bar date has no zero padding, for example 5.3.2024.
-        Form1.ToolStripStatusLabel1.Text = CStr(SDay) & "." & CStr(SMounth) & "." & CStr(SYear)
+        Form1.ToolStripStatusLabel1.Text = SDay & "." & SMounth & "." & SYear
     End Function
 
 
@@ -1588,7 +1588,7 @@ Module Module1
             End If
         End If
 
-        Form1.Den_Ot_Godina.Text = "Ден от годината: " & CStr(Den_Godinka)
+        Form1.Den_Ot_Godina.Text = "Ден от годината: " & Den_Godinka
         ' ProgressBar.Value throws ArgumentOutOfRangeException outside the Minimum to Maximum
         ' range, so the bar's range has to cover 1 to 366.
         Form1.ProgressBar1.Value = Den_Godinka
@@ -1601,35 +1601,35 @@ Module Module1
     ''' </summary>
     Public Function WeekCount() As Integer
 
-        If CDbl(DD) = 1 Then
+        If DD = 1 Then
             DayOfWeek = 1
         End If
 
-        If CDbl(DD) = 2 Then
+        If DD = 2 Then
             DayOfWeek = 2
         End If
 
-        If CDbl(DD) = 3 Then
+        If DD = 3 Then
             DayOfWeek = 3
         End If
 
-        If CDbl(DD) = 4 Then
+        If DD = 4 Then
             DayOfWeek = 4
         End If
 
-        If CDbl(DD) = 5 Then
+        If DD = 5 Then
             DayOfWeek = 5
         End If
 
-        If CDbl(DD) = 6 Then
+        If DD = 6 Then
             DayOfWeek = 6
         End If
 
-        If CDbl(DD) = 7 Then
+        If DD = 7 Then
             DayOfWeek = 7
         End If
 
-        If CDbl(DD) = 0 Then
+        If DD = 0 Then
             DayOfWeek = 7
         End If
 
@@ -1644,7 +1644,7 @@ Module Module1
         ' or a Friday in a leap year. So the 1st shown (Sbor, 0 = Sunday) is then a Friday, or a
         ' Saturday after a leap year, in January, and a Tuesday, or a leap Wednesday, in December.
         Dim LastWeek As Integer = 52
-        If SMounth = 1 And (CDbl(Sbor) = 5 Or CDbl(Sbor) = 6 And (SYear - 1) Mod 4 = 0) Or SMounth = 12 And (CDbl(Sbor) = 2 Or CDbl(Sbor) = 3 And Visokosna) Then
+        If SMounth = 1 And (Sbor = 5 Or Sbor = 6 And (SYear - 1) Mod 4 = 0) Or SMounth = 12 And (Sbor = 2 Or Sbor = 3 And Visokosna) Then
             LastWeek = 53
         End If
         ' A result of 0 means the date falls in the last week of the previous year. A result past
@@ -1657,7 +1657,7 @@ Module Module1
         End If
 
 
-        Form1.labelweek.Text = "Седмица: " & CStr(Week)
+        Form1.labelweek.Text = "Седмица: " & Week
 
 
         ' WeekLine is the highlighted cell's index, and its row is (WeekLine - 1) \ 7 + 1. That
@@ -1665,7 +1665,7 @@ Module Module1
         ' drawn grey. Example: WeekLine 17 is row 3, so with week 11 the rows read 9 to 14.
         If WeekLine >= 1 And WeekLine <= 7 Then
             Form1.week01.ForeColor = Color.Black
-            Form1.week01.Text = CStr(Week)
+            Form1.week01.Text = Week
             Form1.week02.Text = Week + 1
             Form1.week03.Text = Week + 2
             Form1.week04.Text = Week + 3
@@ -1677,7 +1677,7 @@ Module Module1
 
         If WeekLine >= 8 And WeekLine <= 14 Then
             Form1.week02.ForeColor = Color.Black
-            Form1.week02.Text = CStr(Week)
+            Form1.week02.Text = Week
             Form1.week01.Text = Week - 1
             Form1.week03.Text = Week + 1
             Form1.week04.Text = Week + 2
@@ -1689,7 +1689,7 @@ Module Module1
 
         If WeekLine >= 15 And WeekLine <= 21 Then
             Form1.week03.ForeColor = Color.Black
-            Form1.week03.Text = CStr(Week)
+            Form1.week03.Text = Week
             Form1.week01.Text = Week - 2
             Form1.week02.Text = Week - 1
             Form1.week04.Text = Week + 1
@@ -1702,7 +1702,7 @@ Module Module1
 
         If WeekLine >= 22 And WeekLine <= 28 Then
             Form1.week04.ForeColor = Color.Black
-            Form1.week04.Text = CStr(Week)
+            Form1.week04.Text = Week
             Form1.week01.Text = Week - 3
             Form1.week02.Text = Week - 2
             Form1.week03.Text = Week - 1
@@ -1714,7 +1714,7 @@ Module Module1
 
         If WeekLine >= 29 And WeekLine <= 35 Then
             Form1.week05.ForeColor = Color.Black
-            Form1.week05.Text = CStr(Week)
+            Form1.week05.Text = Week
             Form1.week01.Text = Week - 4
             Form1.week02.Text = Week - 3
             Form1.week03.Text = Week - 2
@@ -1728,7 +1728,7 @@ Module Module1
         ' Row six holds only cells 36 to 38.
         If WeekLine >= 36 And WeekLine <= 38 Then
             Form1.week06.ForeColor = Color.Black
-            Form1.week06.Text = CStr(Week)
+            Form1.week06.Text = Week
             Form1.week01.Text = Week - 5
             Form1.week02.Text = Week - 4
             Form1.week03.Text = Week - 3

@@ -333,7 +333,7 @@ Module Module3
             i = i - 1
             ' Rnd() * 125 lies in [0, 125) and the seconds' units digit adds 0 to 9, so simvol is
             ' 0 to 133; only digits (48 to 57) and lowercase letters (97 to 122) are kept.
-            simvol = CInt(Int((125 * Rnd()) + Val(TimeString(7))))
+            simvol = Int((125 * Rnd()) + Val(TimeString(7)))
             If simvol >= 48 And simvol <= 57 Then
                 symbolchr = symbolchr & Chr(simvol)
             End If
