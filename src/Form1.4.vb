@@ -538,36 +538,36 @@ Partial Public Class Form1
         ' the length of the previously chosen month and the day list is rebuilt with that length.
         Select Case SetMonth.SelectedIndex
             Case 0
-                MaxDays = "31"
+                MaxDays = M1
             Case 1
                 ' February is the only month whose length depends on Visokosna: 29 days when it is
                 ' True, 28 when it is False.
                 If Visokosna = False Then
-                    MaxDays = "28"
+                    MaxDays = M2
                 End If
                 If Visokosna = True Then
                     MaxDays = "29"
                 End If
             Case 2
-                MaxDays = "31"
+                MaxDays = M3
             Case 3
-                MaxDays = "30"
+                MaxDays = M4
             Case 4
-                MaxDays = "31"
+                MaxDays = M5
             Case 5
-                MaxDays = "30"
+                MaxDays = M6
             Case 6
-                MaxDays = "31"
+                MaxDays = M7
             Case 7
-                MaxDays = "31"
+                MaxDays = M8
             Case 8
-                MaxDays = "30"
+                MaxDays = M9
             Case 9
-                MaxDays = "31"
+                MaxDays = M10
             Case 10
-                MaxDays = "30"
+                MaxDays = M11
             Case 11
-                MaxDays = "31"
+                MaxDays = M12
         End Select
         ' =============== Reload Dey list
         SetDay.Items.Clear()

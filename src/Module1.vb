@@ -279,19 +279,19 @@ Module Module1
 
         If SMounth = 1 Then
             Mesec = Jan
-            MaxDays = 31
+            MaxDays = M1
         End If
 
         If SMounth = 2 Then
             Mesec = Feb
-            MaxDays = 28
+            MaxDays = M2
         End If
 
         ' These leap-year checks come after the plain January and February ones so that they
         ' overwrite Mesec and MaxDays. Putting them earlier would lose the leap codes.
         If SMounth = 1 And Visokosna = True Then
             Mesec = JanV
-            MaxDays = 31
+            MaxDays = M1
         End If
 
         If SMounth = 2 And Visokosna = True Then
@@ -301,52 +301,52 @@ Module Module1
 
         If SMounth = 3 Then
             Mesec = Mar
-            MaxDays = 31
+            MaxDays = M3
         End If
 
         If SMounth = 4 Then
             Mesec = Apr
-            MaxDays = 30
+            MaxDays = M4
         End If
 
         If SMounth = 5 Then
             Mesec = May
-            MaxDays = 31
+            MaxDays = M5
         End If
 
         If SMounth = 6 Then
             Mesec = Jun
-            MaxDays = 30
+            MaxDays = M6
         End If
 
         If SMounth = 7 Then
             Mesec = Jul
-            MaxDays = 31
+            MaxDays = M7
         End If
 
         If SMounth = 8 Then
             Mesec = Aug
-            MaxDays = 31
+            MaxDays = M8
         End If
 
         If SMounth = 9 Then
             Mesec = Sep
-            MaxDays = 30
+            MaxDays = M9
         End If
 
         If SMounth = 10 Then
             Mesec = Oct
-            MaxDays = 31
+            MaxDays = M10
         End If
 
         If SMounth = 11 Then
             Mesec = Nov
-            MaxDays = 30
+            MaxDays = M11
         End If
 
         If SMounth = 12 Then
             Mesec = Dec
-            MaxDays = 31
+            MaxDays = M12
         End If
         ' Weekday of the 1st of the month by the key-value method: century offset + two-digit year
         ' + its leap count (YY \ 4) + month code + 1, then Mod 7. The result runs from 0 = Sunday
