@@ -573,18 +573,18 @@ Partial Public Class Form1
         SetDay.Items.Clear()
         ' MaxDays holds text, which VB converts to a number for the loop bound, so "30" runs the
         ' loop 1 To 30.
-        For Loc1 As Integer = 1 To MaxDays
+        For DayNumber As Integer = 1 To MaxDays
             ' When the counter reaches SDay, "Днес" goes in that slot. The counter is then moved
             ' forward one, so the next line adds the following day right after it. For example,
             ' with SDay = 5 and a 30-day month the list reads 01, 02, 03, 04, Днес, 06 … 30, still
             ' 30 entries. The match uses only the day number, so the same slot is marked in
             ' whatever month is chosen.
-            If Loc1 = SDay Then
-                SetDay.Items.Add("Днес") : Loc1 += 1
+            If DayNumber = SDay Then
+                SetDay.Items.Add("Днес") : DayNumber += 1
             End If
             ' Days 1 to 9 are added as zero-padded strings ("01"…"09"). Days 10 and up are added
             ' as Integers. Anything that reads SetDay.Items back gets both kinds of value.
-            If Loc1 < 10 Then : SetDay.Items.Add("0" & Loc1) : End If : If Loc1 >= 10 Then : SetDay.Items.Add(Loc1) : End If
+            If DayNumber < 10 Then : SetDay.Items.Add("0" & DayNumber) : End If : If DayNumber >= 10 Then : SetDay.Items.Add(DayNumber) : End If
 
             ' This runs only once the list passes MaxDays entries. That happens when SDay is the
             ' last day of the chosen month: the step past "Днес" then adds an Integer MaxDays + 1.
@@ -592,7 +592,7 @@ Partial Public Class Form1
             ' are stored as Integers, not strings.
             If SetDay.Items.Count > MaxDays Then : SetDay.Items.Remove(CInt(MaxDays) + 1) : End If
 
-        Next Loc1
+        Next DayNumber
         ' The first nine entries get a leading "0" so that SelectMounth has two characters. With
         ' numeric item text, index 2 ("3") gives "03", while index 9 ("10") is used as is.
         If SetMonth.SelectedIndex < 9 Then

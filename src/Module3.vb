@@ -63,9 +63,9 @@ Module Module3
             Form3.saveslist.SelectedIndex = i
             On Error Resume Next
             If System.IO.File.Exists(ZapiskiPath & Form3.saveslist.Text) = True Then
-                Dim translator1 As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
-                Form3.txtOpenFiles.Text = translator1.ReadToEnd
-                translator1.Close()
+                Dim readertxt As IO.StreamReader = New IO.StreamReader(ZapiskiPath & Form3.saveslist.Text)
+                Form3.txtOpenFiles.Text = readertxt.ReadToEnd
+                readertxt.Close()
                 Form3.txtOpenFiles.Select(0, 0)
             End If
             If SetTimeSh <> Form3.txtOpenFiles.Lines(0) Then
