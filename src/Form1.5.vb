@@ -325,14 +325,14 @@ Partial Public Class Form1
         ' DateString is always "MM-dd-yyyy". Positions 0-1 hold the month, 3-4 the day and 6-9 the
         ' year; the dashes at 2 and 5 are skipped. The string is read eight times, so a date
         ' change during this handler could mix two dates.
-        Mounth = DateAndTime.DateString.Chars(0)
-        Mounth2 = DateAndTime.DateString.Chars(1)
-        Day = DateAndTime.DateString.Chars(3)
-        Day2 = DateAndTime.DateString.Chars(4)
-        Year = DateAndTime.DateString.Chars(6)
-        Year2 = DateAndTime.DateString.Chars(7)
-        Year3 = DateAndTime.DateString.Chars(8)
-        Year4 = DateAndTime.DateString.Chars(9)
+        Mounth = DateString(0)
+        Mounth2 = DateString(1)
+        Day = DateString(3)
+        Day2 = DateString(4)
+        Year = DateString(6)
+        Year2 = DateString(7)
+        Year3 = DateString(8)
+        Year4 = DateString(9)
         SDay = Day & Day2
         SMounth = Mounth & Mounth2
         SYear = Year & Year2 & Year3 & Year4

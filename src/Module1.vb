@@ -1892,7 +1892,7 @@ Module Module1
     Public Function SetTopic1() As Integer
         On Error Resume Next
         Theme = 1
-        Call Module3.savesettings()
+        Call savesettings()
         Form1.MnuStandartTopicToolStripMenuItemToolStripMenuItem.Checked = True
         Form1.MnuTopic1ToolStripMenuItemToolStripMenuItem.Checked = False
         Form1.MnuTopic2ToolStripMenuItemToolStripMenuItem.Checked = False
@@ -2018,7 +2018,7 @@ Module Module1
     Public Function SetTopic2() As Integer
         On Error Resume Next
         Theme = 2
-        Call Module3.savesettings()
+        Call savesettings()
         Form1.MnuStandartTopicToolStripMenuItemToolStripMenuItem.Checked = False
         Form1.MnuTopic1ToolStripMenuItemToolStripMenuItem.Checked = True
         Form1.MnuTopic2ToolStripMenuItemToolStripMenuItem.Checked = False
@@ -2144,7 +2144,7 @@ Module Module1
     Public Function SetTopic3() As Integer
         On Error Resume Next
         Theme = 3
-        Call Module3.savesettings()
+        Call savesettings()
         Form1.MnuStandartTopicToolStripMenuItemToolStripMenuItem.Checked = False
         Form1.MnuTopic1ToolStripMenuItemToolStripMenuItem.Checked = False
         Form1.MnuTopic2ToolStripMenuItemToolStripMenuItem.Checked = True
