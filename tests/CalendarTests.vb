@@ -100,10 +100,10 @@ Public Class CalendarTests
         Ui.Run(Sub()
                    Dim f = Ui.ShowMonth(2026, 7)
                    Assert.Equal(RealGrid(2026, 7), Grid(f))
-                   f.FebToolStripMenuItemToolStripMenuItem.PerformClick()
-                   Assert.Equal(1, f.Mes.SelectedIndex)
-                   Assert.Equal(RealGrid(2026, 2), Grid(f))
-                   AssertDay(f, New Date(2026, 2, Math.Min(Date.Today.Day, 28)))
+                   f.MarToolStripMenuItemToolStripMenuItem.PerformClick()
+                   Assert.Equal(2, f.Mes.SelectedIndex)
+                   Assert.Equal(RealGrid(2026, 3), Grid(f))
+                   AssertDay(f, New Date(2026, 3, Date.Today.Day))
                End Sub)
     End Sub
 
